@@ -70,9 +70,9 @@ Public MustInherit Class RunningProgram
     End Sub
 
     ''' <summary>A click kept apart from the one before by the double-click time, as a user's clicks are.</summary>
-    Protected Sub Click(where As Func(Of Form1, Point))
+    Protected Sub Click(where As Func(Of Form1, Point), Optional clicks As String = "click 1")
         Thread.Sleep(SystemInformation.DoubleClickTime)
-        Pointer(where, "click 1")
+        Pointer(where, clicks)
     End Sub
 
     Protected Shared Sub Xdo(arguments As String)
