@@ -92,6 +92,10 @@ Public Class Form1Tests
     Sub DoubleClickDeletesAFrameFromBothListsButNeverTheLastOne()
         InsertFrame("BtnPattern1")
         InsertFrame("BtnPattern2")
+        OnUi(Sub(f) f.ListBox2.SelectedIndex = 1)
+        Click(Function(f) f.ListBox2.PointToScreen(New Point(30, f.ListBox2.ClientSize.Height - 5)), "click --repeat 2 --delay 80 1")
+        Thread.Sleep(500)
+        Assert.Equal(2, OnUi(Function(f) f.ListBox2.Items.Count))
         Dim first As Func(Of Form1, Point) = Function(f) f.ListBox2.PointToScreen(f.ListBox2.GetItemRectangle(0).Location + New Size(30, 5))
         Click(first, "click --repeat 2 --delay 80 1")
         Wait(Function() OnUi(Function(f) f.ListBox2.Items.Count) = 1)
@@ -119,7 +123,12 @@ Public Class Form1Tests
                  Assert.Equal("&Play (P)", f.Button2.Text)
                  Assert.False(f.Timer2.Enabled)
                  Assert.All(others(f), Sub(c) Assert.True(c.Enabled))
+                 f.Button2.PerformClick()
              End Sub)
+        Click(Function(f) f.ListBox2.PointToScreen(f.ListBox2.GetItemRectangle(0).Location + New Size(30, 5)), "click --repeat 2 --delay 80 1")
+        Wait(Function() OnUi(Function(f) f.ListBox2.Items.Count) = 1)
+        OnUi(Sub(f) f.Button2.PerformClick())
+        Assert.False(OnUi(Function(f) f.Timer2.Enabled), "Stop after a frame was deleted during play")
     End Sub
 
     <Fact>

@@ -135,7 +135,8 @@ Public Class Form1
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
-        If ListBox2.Items.Count >= 2 Then
+        ' Stop works even when double-clicks during play left fewer than two frames.
+        If ListBox2.Items.Count >= 2 OrElse EtatTimer Then
             ListBox2.SelectedIndex = ListBox2.Items.Count - 1     'last line of listbox
             ' Selecting the last item and then index 0 makes SelectedIndexChanged fire even when
             ' index 0 was already selected, so the first frame is always redrawn.
@@ -151,7 +152,8 @@ Public Class Form1
     End Sub
 
     Private Sub ListBox2_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ListBox2.MouseDoubleClick
-        Dim id As Integer = ListBox2.SelectedIndex
+        ' The frame under the pointer, or none: a double-click on the blank space deletes nothing.
+        Dim id As Integer = ListBox2.IndexFromPoint(e.Location)
 
         'if list box >1 one element
         If ListBox2.Items.Count > 1 AndAlso id >= 0 Then
