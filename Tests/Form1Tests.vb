@@ -30,6 +30,12 @@ Public Class Form1Tests
         Window.EndInvoke(clicked)
     End Sub
 
+    Private Const DoubleClick = "click --repeat 2 --delay 80 1"
+
+    Private Shared Function FirstFrame(f As Form1) As Point
+        Return f.ListBox2.PointToScreen(f.ListBox2.GetItemRectangle(0).Location + New Size(30, 5))
+    End Function
+
     Private Function Lists() As String()()
         Return OnUi(Function(f) {f.ListBox2.Items.Cast(Of String)().ToArray(), f.ListBox1.Items.Cast(Of String)().ToArray()})
     End Function
@@ -93,14 +99,13 @@ Public Class Form1Tests
         InsertFrame("BtnPattern1")
         InsertFrame("BtnPattern2")
         OnUi(Sub(f) f.ListBox2.SelectedIndex = 1)
-        Click(Function(f) f.ListBox2.PointToScreen(New Point(30, f.ListBox2.ClientSize.Height - 5)), "click --repeat 2 --delay 80 1")
+        Click(Function(f) f.ListBox2.PointToScreen(New Point(30, f.ListBox2.ClientSize.Height - 5)), DoubleClick)
         Thread.Sleep(500)
         Assert.Equal(2, OnUi(Function(f) f.ListBox2.Items.Count))
-        Dim first As Func(Of Form1, Point) = Function(f) f.ListBox2.PointToScreen(f.ListBox2.GetItemRectangle(0).Location + New Size(30, 5))
-        Click(first, "click --repeat 2 --delay 80 1")
+        Click(AddressOf FirstFrame, DoubleClick)
         Wait(Function() OnUi(Function(f) f.ListBox2.Items.Count) = 1)
         Assert.Equal({"48,0,0,0,0,0,0,0"}, Lists()(1))
-        Click(first, "click --repeat 2 --delay 80 1")
+        Click(AddressOf FirstFrame, DoubleClick)
         Thread.Sleep(500)
         Assert.Equal(1, OnUi(Function(f) f.ListBox2.Items.Count))
     End Sub
@@ -125,7 +130,7 @@ Public Class Form1Tests
                  Assert.All(others(f), Sub(c) Assert.True(c.Enabled))
                  f.Button2.PerformClick()
              End Sub)
-        Click(Function(f) f.ListBox2.PointToScreen(f.ListBox2.GetItemRectangle(0).Location + New Size(30, 5)), "click --repeat 2 --delay 80 1")
+        Click(AddressOf FirstFrame, DoubleClick)
         Wait(Function() OnUi(Function(f) f.ListBox2.Items.Count) = 1)
         OnUi(Sub(f) f.Button2.PerformClick())
         Assert.False(OnUi(Function(f) f.Timer2.Enabled), "Stop after a frame was deleted during play")
