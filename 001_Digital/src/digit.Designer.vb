@@ -134,7 +134,7 @@ Partial Class digit
         '
         'BtnPattern4
         '
-        Me.BtnPattern4.BackgroundImage = My.Resources.Resources._6464979846
+        Me.BtnPattern4.BackgroundImage = My.Resources.Resources.Pattern4
         Me.BtnPattern4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnPattern4.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnPattern4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -146,7 +146,7 @@ Partial Class digit
         '
         'BtnPattern3
         '
-        Me.BtnPattern3.BackgroundImage = My.Resources.Resources.re979799
+        Me.BtnPattern3.BackgroundImage = My.Resources.Resources.Pattern3
         Me.BtnPattern3.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnPattern3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BtnPattern3.Location = New System.Drawing.Point(47, 170)
@@ -157,7 +157,7 @@ Partial Class digit
         '
         'BtnPattern2
         '
-        Me.BtnPattern2.BackgroundImage = My.Resources.Resources.rect45555499
+        Me.BtnPattern2.BackgroundImage = My.Resources.Resources.Pattern2
         Me.BtnPattern2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnPattern2.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnPattern2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -169,7 +169,7 @@ Partial Class digit
         '
         'BtnPattern1
         '
-        Me.BtnPattern1.BackgroundImage = My.Resources.Resources._654645646548
+        Me.BtnPattern1.BackgroundImage = My.Resources.Resources.Pattern1
         Me.BtnPattern1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnPattern1.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnPattern1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -181,7 +181,7 @@ Partial Class digit
         '
         'BtnRemplirBas
         '
-        Me.BtnRemplirBas.BackgroundImage = My.Resources.Resources.fgjfdgj
+        Me.BtnRemplirBas.BackgroundImage = My.Resources.Resources.RemplirBas
         Me.BtnRemplirBas.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnRemplirBas.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnRemplirBas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -193,7 +193,7 @@ Partial Class digit
         '
         'BtnRemplirHaut
         '
-        Me.BtnRemplirHaut.BackgroundImage = My.Resources.Resources._645646
+        Me.BtnRemplirHaut.BackgroundImage = My.Resources.Resources.RemplirHaut
         Me.BtnRemplirHaut.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnRemplirHaut.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnRemplirHaut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -205,7 +205,7 @@ Partial Class digit
         '
         'BtnToutVider
         '
-        Me.BtnToutVider.BackgroundImage = My.Resources.Resources.g6s5g46s
+        Me.BtnToutVider.BackgroundImage = My.Resources.Resources.ToutVider
         Me.BtnToutVider.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnToutVider.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnToutVider.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -217,7 +217,7 @@ Partial Class digit
         '
         'BtnToutRemplir
         '
-        Me.BtnToutRemplir.BackgroundImage = My.Resources.Resources._0
+        Me.BtnToutRemplir.BackgroundImage = My.Resources.Resources.ToutRemplir
         Me.BtnToutRemplir.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnToutRemplir.FlatAppearance.BorderColor = System.Drawing.Color.RoyalBlue
         Me.BtnToutRemplir.FlatStyle = System.Windows.Forms.FlatStyle.Flat

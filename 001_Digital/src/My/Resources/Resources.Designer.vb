@@ -44,58 +44,58 @@ Namespace My.Resources
             End Set
         End Property
 
-        Friend ReadOnly Property _0() As System.Drawing.Bitmap
+        Friend ReadOnly Property ToutRemplir() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_0", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("ToutRemplir", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _645646() As System.Drawing.Bitmap
+        Friend ReadOnly Property RemplirHaut() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_645646", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("RemplirHaut", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _6464979846() As System.Drawing.Bitmap
+        Friend ReadOnly Property Pattern4() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_6464979846", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Pattern4", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _654645646548() As System.Drawing.Bitmap
+        Friend ReadOnly Property Pattern1() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_654645646548", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Pattern1", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property fgjfdgj() As System.Drawing.Bitmap
+        Friend ReadOnly Property RemplirBas() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("fgjfdgj", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("RemplirBas", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property g6s5g46s() As System.Drawing.Bitmap
+        Friend ReadOnly Property ToutVider() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("g6s5g46s", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("ToutVider", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property re979799() As System.Drawing.Bitmap
+        Friend ReadOnly Property Pattern3() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("re979799", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Pattern3", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property rect45555499() As System.Drawing.Bitmap
+        Friend ReadOnly Property Pattern2() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("rect45555499", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Pattern2", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
